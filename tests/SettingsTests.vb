@@ -22,6 +22,7 @@ Public Class SettingsTests
                 End Sub)
             Global._500_Rummy.My.Settings.Reload()
             Assert.Equal(100, Global._500_Rummy.My.Settings.Speed)
+            Assert.Equal("Robin", Global._500_Rummy.My.Settings.Robot)
         Finally
             RemoveSavedSettings()
         End Try
